@@ -269,15 +269,19 @@ Public Class frmHackingConsole
             portscanned = True
         End If
 
-        ' This prints the session IDs from SelfCheck. The random status check, SysCheck, is
-        ' reachable only from the menu.
+        ' This prints the session IDs from SelfCheck.
         If txtSend.Text = "?get.my_info" Then
             SelfCheck()
         End If
 
+        ' The random status check, as the menu's Run Program Check does.
+        If txtSend.Text = "!run.self_check" Then
+            SysCheck()
+        End If
+
         ' Each matching command opens a new frmPort1 window.
         If txtSend.Text = "!access.4465436-445917-984" Then
-            HackPort1(sender, e)
+            HackPort1("4465436-445917-984")
         End If
 
         If txtSend.Text = "!access.8433575-951456-365" Then
@@ -347,46 +351,50 @@ Public Class frmHackingConsole
         sw.Close()
     End Sub
 
-    Private Sub HackPort1(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Opens a port window for the key and logs the access; HackPort2 to HackPort8 hand on their keys.
+    ''' </summary>
+    Private Sub HackPort1(ByVal key As String)
         Dim port As New frmPort1
+        port.PortKey = key
         port.Show()
         port.BringToFront()
-        txtLog.AppendText(vbNewLine & vbNewLine & "Port: 4465436-445917-984 accessed at " & Now & vbNewLine & "Hacking Commenced At Port: 4465436-445917-984" & vbNewLine & "Access To Port Granted")
+        txtLog.AppendText(vbNewLine & vbNewLine & "Port: " & key & " accessed at " & Now & vbNewLine & "Hacking Commenced At Port: " & key & vbNewLine & "Access To Port Granted")
 
 
         Dim sw2 As New System.IO.StreamWriter("templog.thl", True)
 
-        sw2.WriteLine(vbNewLine & "Port: 4465436-445917-984 accessed at " & Now & vbNewLine & "Hacking Commenced At Port: 4465436-445917-984" & vbNewLine & "Access To Port Granted")
+        sw2.WriteLine(vbNewLine & "Port: " & key & " accessed at " & Now & vbNewLine & "Hacking Commenced At Port: " & key & vbNewLine & "Access To Port Granted")
         sw2.Close()
 
     End Sub
 
     Private Sub HackPort2()
-
+        HackPort1("8433575-951456-365")
     End Sub
 
     Private Sub HackPort3()
-
+        HackPort1("8521156-657894-876")
     End Sub
 
     Private Sub HackPort4()
-
+        HackPort1("6745891-852354-951")
     End Sub
 
     Private Sub HackPort5()
-
+        HackPort1("4351836-855317-873")
     End Sub
 
     Private Sub HackPort6()
-
+        HackPort1("3215989-798731-361")
     End Sub
 
     Private Sub HackPort7()
-
+        HackPort1("9513575-654852-917")
     End Sub
 
     Private Sub HackPort8()
-
+        HackPort1("3659512687-35412698547-3215G")
     End Sub
 
     ''' <summary>

@@ -3,13 +3,17 @@ Option Explicit On
 
 Public Class frmPort1
 
+    ' The key of the port this window was opened for; the console sets it before Show.
+    Public PortKey As String = "4465436-445917-984"
+
     Private Sub frmPort1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Label1.Text = "Port " & PortKey
         ' Only Timer1 starts here; each later timer waits for the stage before it.
         Me.Timer1.Enabled = True
         ' The relative path resolves against the current working directory. Append mode creates
         ' the file if it is absent and keeps earlier sessions.
         Dim objwriter As New System.IO.StreamWriter("templog.thl", True)
-        objwriter.WriteLine(vbCrLf & vbCrLf & "[-] Port 4465436-445917-984 [-]")
+        objwriter.WriteLine(vbCrLf & vbCrLf & "[-] Port " & PortKey & " [-]")
         objwriter.Close()
     End Sub
 
@@ -36,11 +40,11 @@ Public Class frmPort1
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Me.txtIO.AppendText("Port KEY ID: 4465436-445917-984" & vbCrLf)
+        Me.txtIO.AppendText("Port KEY ID: " & PortKey & vbCrLf)
         Me.txtIO.AppendText("Port STRING ID: ALPHA" & vbCrLf)
         Me.txtIO.AppendText("Local Port STRING ID: LOCAL_TEMP" & vbCrLf)
         Dim objwriter As New System.IO.StreamWriter("templog.thl", True)
-        objwriter.WriteLine(vbCrLf & "Port KEY ID: 4465436-445917-984" & vbCrLf & "Port STRING ID: ALPHA" & vbCrLf & "Local Port STRING ID: LOCAL_TEMP")
+        objwriter.WriteLine(vbCrLf & "Port KEY ID: " & PortKey & vbCrLf & "Port STRING ID: ALPHA" & vbCrLf & "Local Port STRING ID: LOCAL_TEMP")
         objwriter.Close()
         Me.Timer3.Enabled = True
         Me.Timer2.Enabled = False
