@@ -72,6 +72,11 @@ Public Class frmHackingConsole
         End If
     End Sub
 
+    ''' <summary>
+    ''' This tests txtIO's length, and txtIO_TextChanged empties txtIO as soon as it is full, so the
+    ''' body does not run. txtLog is a view of templog.thl that Logger_Tick reloads; its text is
+    ''' already in the file.
+    ''' </summary>
     Private Sub txtLog_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLog.TextChanged
         If txtIO.TextLength = txtIO.MaxLength Then
             Dim sw As New System.IO.StreamWriter("templog.thl", True)
