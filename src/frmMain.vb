@@ -21,12 +21,12 @@ Public Class frmMain
     End Sub
 
     Private Sub btnTips_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTips.Click
-        Dim frmTipz As New frmTips
-        frmTipz.Show()
+        Dim frmTipsForm As New frmTips
+        frmTipsForm.Show()
     End Sub
     Private Sub btnWarnings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWarnings.Click
-        Dim frmWarnign As New frmWarnings
-        frmWarnign.Show()
+        Dim frmWarningsForm As New frmWarnings
+        frmWarningsForm.Show()
     End Sub
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
@@ -35,8 +35,8 @@ Public Class frmMain
     End Sub
 
     Private Sub btnBegin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBegin.Click
-        Dim frmHia As New frmHackingConsole
-        frmHia.Show()
+        Dim frmConsole As New frmHackingConsole
+        frmConsole.Show()
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
