@@ -34,7 +34,7 @@ Partial Class frmHackingConsole
     Friend WithEvents Tab3 As System.Windows.Forms.TabPage
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents mnuPrepConsole As System.Windows.Forms.MenuItem
-    Friend WithEvents txtResults As System.Windows.Forms.TextBox
+    Friend WithEvents txtNotes As System.Windows.Forms.TextBox
     Friend WithEvents Tab4 As System.Windows.Forms.TabPage
     Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem11 As System.Windows.Forms.MenuItem
@@ -90,7 +90,7 @@ Partial Class frmHackingConsole
         Me.TabControl = New System.Windows.Forms.TabControl
         Me.Tab1 = New System.Windows.Forms.TabPage
         Me.Tab2 = New System.Windows.Forms.TabPage
-        Me.txtResults = New System.Windows.Forms.TextBox
+        Me.txtNotes = New System.Windows.Forms.TextBox
         Me.Tab3 = New System.Windows.Forms.TabPage
         Me.txtSysCheckResults = New System.Windows.Forms.TextBox
         Me.Tab4 = New System.Windows.Forms.TabPage
@@ -291,29 +291,29 @@ Partial Class frmHackingConsole
         '
         Me.Tab2.BackColor = System.Drawing.SystemColors.ControlDark
         Me.Tab2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Tab2.Controls.Add(Me.txtResults)
+        Me.Tab2.Controls.Add(Me.txtNotes)
         Me.Tab2.Location = New System.Drawing.Point(4, 22)
         Me.Tab2.Name = "Tab2"
         Me.Tab2.Size = New System.Drawing.Size(416, 212)
         Me.Tab2.TabIndex = 1
         Me.Tab2.Text = "Notes/Misc. Info"
         '
-        'txtResults
+        'txtNotes
         '
-        Me.txtResults.AcceptsReturn = True
-        Me.txtResults.AcceptsTab = True
-        Me.txtResults.AutoSize = False
-        Me.txtResults.BackColor = System.Drawing.Color.Black
-        Me.txtResults.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txtResults.Font = New System.Drawing.Font("Lucida Console", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtResults.ForeColor = System.Drawing.Color.Lime
-        Me.txtResults.Location = New System.Drawing.Point(0, 0)
-        Me.txtResults.Multiline = True
-        Me.txtResults.Name = "txtResults"
-        Me.txtResults.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtResults.Size = New System.Drawing.Size(412, 208)
-        Me.txtResults.TabIndex = 4
-        Me.txtResults.Text = ""
+        Me.txtNotes.AcceptsReturn = True
+        Me.txtNotes.AcceptsTab = True
+        Me.txtNotes.AutoSize = False
+        Me.txtNotes.BackColor = System.Drawing.Color.Black
+        Me.txtNotes.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtNotes.Font = New System.Drawing.Font("Lucida Console", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtNotes.ForeColor = System.Drawing.Color.Lime
+        Me.txtNotes.Location = New System.Drawing.Point(0, 0)
+        Me.txtNotes.Multiline = True
+        Me.txtNotes.Name = "txtNotes"
+        Me.txtNotes.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtNotes.Size = New System.Drawing.Size(412, 208)
+        Me.txtNotes.TabIndex = 4
+        Me.txtNotes.Text = ""
         '
         'Tab3
         '

@@ -48,14 +48,14 @@ Public Class frmHackingConsole
         End If
     End Sub
 
-    Private Sub txtNotes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtResults.TextChanged
-        If txtResults.TextLength = txtResults.MaxLength Then
+    Private Sub txtNotes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNotes.TextChanged
+        If txtNotes.TextLength = txtNotes.MaxLength Then
             ' Notes overflow goes to notes.txt, not to the session log.
             Dim sw As New System.IO.StreamWriter("notes.txt", True)
 
-            sw.WriteLine(vbNewLine & vbNewLine & Now & vbNewLine & txtResults.Text)
+            sw.WriteLine(vbNewLine & vbNewLine & Now & vbNewLine & txtNotes.Text)
             sw.Close()
-            txtResults.Text = ""
+            txtNotes.Text = ""
         End If
     End Sub
 
@@ -507,7 +507,7 @@ Public Class frmHackingConsole
             ' It saves the prep console, notes and log boxes, but not the self-check box.
             Dim ExportSR As New System.IO.StreamWriter("CrashCollection.txt")
             ExportSR.WriteLine(txtIO.Text)
-            ExportSR.WriteLine(txtResults.Text)
+            ExportSR.WriteLine(txtNotes.Text)
             ExportSR.WriteLine(txtLog.Text)
             ExportSR.Close()
 
@@ -612,7 +612,7 @@ Public Class frmHackingConsole
     Private Sub mnuAddToNotes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAddToNotes.Click
         Dim sr As System.IO.StreamReader
         sr = New System.IO.StreamReader("templog.thl")
-        txtResults.AppendText(sr.ReadToEnd)
+        txtNotes.AppendText(sr.ReadToEnd)
         sr.Close()
     End Sub
 

@@ -96,7 +96,7 @@ Public Class ConsoleTests
 
     <Fact>
     Public Sub ProgramCheckCrashSavesTheBoxesAndClosesTheConsole()
-        Console.txtResults.Text = "my notes"
+        Console.txtNotes.Text = "my notes"
         ' This seed rolls four fives, the only crash.
         Rnd(-1)
         Randomize(14393)
@@ -128,9 +128,9 @@ Public Class ConsoleTests
 
     <Fact>
     Public Sub AddEntireHackingLogToNotes()
-        Console.txtResults.Text = "my notes "
+        Console.txtNotes.Text = "my notes "
         Console.mnuAddToNotes.PerformClick()
-        Assert.Equal("my notes " & TempLog(), Console.txtResults.Text)
+        Assert.Equal("my notes " & TempLog(), Console.txtNotes.Text)
     End Sub
 
     <Fact>
@@ -169,9 +169,9 @@ Public Class ConsoleTests
 
     <Fact>
     Public Sub FullBoxesWriteToTheirFileAndAreCleared()
-        Dim notes As New String("n"c, Console.txtResults.MaxLength)
-        Console.txtResults.Text = notes
-        Assert.Equal("", Console.txtResults.Text)
+        Dim notes As New String("n"c, Console.txtNotes.MaxLength)
+        Console.txtNotes.Text = notes
+        Assert.Equal("", Console.txtNotes.Text)
         Assert.Contains(notes, File.ReadAllText("notes.txt"))
         For Each box As TextBox In {Console.txtIO, Console.txtSysCheckResults}
             Dim text As New String("x"c, box.MaxLength)
