@@ -409,12 +409,12 @@ Public Class frmHackingConsole
     Private Sub SysCheck()
         TabControl.SelectedTab = Tab3
 
-        Dim RAM As String
-        Dim EncryptionHandlingPower As String
-        Dim Integrity As String
-        Dim LoggingPower As String
-        Dim ignoreme As Integer
-        ignoreme = 0
+        Dim CompileStatus As String
+        Dim ExecutionStatus As String
+        Dim ProcessingStatus As String
+        Dim TranslationStatus As String
+        Dim TotalScore As Integer
+        TotalScore = 0
 
         Dim Rand1 As Integer
         Rand1 = Int(Rnd() * 10 + 1)
@@ -428,47 +428,47 @@ Public Class frmHackingConsole
         ' Each roll is 1 to 10. Below 5 scores 2 ("Fair", 40%), exactly 5 scores 1 ("Poor", 10%),
         ' and above 5 scores 3 ("Good", 50%).
         If Rand1 < 5 Then
-            Integrity = "Fair"
-            ignoreme = ignoreme + 2
+            ProcessingStatus = "Fair"
+            TotalScore = TotalScore + 2
         ElseIf Rand1 = 5 Then
-            Integrity = "Poor"
-            ignoreme = ignoreme + 1
+            ProcessingStatus = "Poor"
+            TotalScore = TotalScore + 1
         ElseIf Rand1 > 5 Then
-            Integrity = "Good"
-            ignoreme = ignoreme + 3
+            ProcessingStatus = "Good"
+            TotalScore = TotalScore + 3
         End If
 
         If Rand2 < 5 Then
-            RAM = "Fair"
-            ignoreme = ignoreme + 2
+            CompileStatus = "Fair"
+            TotalScore = TotalScore + 2
         ElseIf Rand2 = 5 Then
-            RAM = "Poor"
-            ignoreme = ignoreme + 1
+            CompileStatus = "Poor"
+            TotalScore = TotalScore + 1
         ElseIf Rand2 > 5 Then
-            RAM = "Good"
-            ignoreme = ignoreme + 3
+            CompileStatus = "Good"
+            TotalScore = TotalScore + 3
         End If
 
         If Rand3 < 5 Then
-            LoggingPower = "Fair"
-            ignoreme = ignoreme + 2
+            TranslationStatus = "Fair"
+            TotalScore = TotalScore + 2
         ElseIf Rand3 = 5 Then
-            LoggingPower = "Poor"
-            ignoreme = ignoreme + 1
+            TranslationStatus = "Poor"
+            TotalScore = TotalScore + 1
         ElseIf Rand3 > 5 Then
-            LoggingPower = "Good"
-            ignoreme = ignoreme + 3
+            TranslationStatus = "Good"
+            TotalScore = TotalScore + 3
         End If
 
         If Rand4 < 5 Then
-            EncryptionHandlingPower = "Fair"
-            ignoreme = ignoreme + 2
+            ExecutionStatus = "Fair"
+            TotalScore = TotalScore + 2
         ElseIf Rand4 = 5 Then
-            EncryptionHandlingPower = "Poor"
-            ignoreme = ignoreme + 1
+            ExecutionStatus = "Poor"
+            TotalScore = TotalScore + 1
         ElseIf Rand4 > 5 Then
-            EncryptionHandlingPower = "Good"
-            ignoreme = ignoreme + 3
+            ExecutionStatus = "Good"
+            TotalScore = TotalScore + 3
         End If
 
 
@@ -476,15 +476,15 @@ Public Class frmHackingConsole
         ' The four scores sum to 4 through 12. A total of 4 needs all four rolls to be 5, so a
         ' crash comes up about once in 10,000 checks. For example, rolls 3, 5, 8, 9 give 2+1+3+3 =
         ' 9, which is "Fair".
-        If ignoreme = 4 Then
+        If TotalScore = 4 Then
             Status = "SYSTEM CRASH"
             Dim crashes As New frmCrash
             crashes.Show()
-        ElseIf ignoreme > 4 And ignoreme <= 6 Then
+        ElseIf TotalScore > 4 And TotalScore <= 6 Then
             Status = "Poor"
-        ElseIf ignoreme > 6 And ignoreme <= 9 Then
+        ElseIf TotalScore > 6 And TotalScore <= 9 Then
             Status = "Fair"
-        ElseIf ignoreme > 9 And ignoreme <= 12 Then
+        ElseIf TotalScore > 9 And TotalScore <= 12 Then
             Status = "Good"
         End If
 
@@ -495,10 +495,10 @@ Public Class frmHackingConsole
         txtSysCheckResults.AppendText(vbNewLine & "" & Now & "")
         txtSysCheckResults.AppendText(vbNewLine & "------------")
         txtSysCheckResults.AppendText(vbNewLine & "Overall Status: " & Status)
-        txtSysCheckResults.AppendText(vbNewLine & "Processing Status: " & Integrity)
-        txtSysCheckResults.AppendText(vbNewLine & "Compile Status: " & RAM)
-        txtSysCheckResults.AppendText(vbNewLine & "Translation Status: " & LoggingPower)
-        txtSysCheckResults.AppendText(vbNewLine & "Execution Status: " & EncryptionHandlingPower)
+        txtSysCheckResults.AppendText(vbNewLine & "Processing Status: " & ProcessingStatus)
+        txtSysCheckResults.AppendText(vbNewLine & "Compile Status: " & CompileStatus)
+        txtSysCheckResults.AppendText(vbNewLine & "Translation Status: " & TranslationStatus)
+        txtSysCheckResults.AppendText(vbNewLine & "Execution Status: " & ExecutionStatus)
         If Status = "SYSTEM CRASH" Then
             txtSysCheckResults.AppendText(vbNewLine & "Logging Status: Poor")
             Dim response As DialogResult
