@@ -286,7 +286,7 @@ Public Class frmHackingConsole
 
         ' Each matching command opens a new frmPort1 window.
         If txtSend.Text = "!access.4465436-445917-984" Then
-            HackPort1("4465436-445917-984")
+            HackPort("4465436-445917-984")
         End If
 
         If txtSend.Text = "!access.8433575-951456-365" Then
@@ -359,7 +359,7 @@ Public Class frmHackingConsole
     ''' <summary>
     ''' Opens a port window for the key and logs the access; HackPort2 to HackPort8 hand on their keys.
     ''' </summary>
-    Private Sub HackPort1(ByVal key As String)
+    Private Sub HackPort(ByVal key As String)
         Dim port As New frmPort1
         port.PortKey = key
         port.Show()
@@ -367,39 +367,39 @@ Public Class frmHackingConsole
         txtLog.AppendText(vbNewLine & vbNewLine & "Port: " & key & " accessed at " & Now & vbNewLine & "Hacking Commenced At Port: " & key & vbNewLine & "Access To Port Granted")
 
 
-        Dim sw2 As New System.IO.StreamWriter("templog.thl", True)
+        Dim sw As New System.IO.StreamWriter("templog.thl", True)
 
-        sw2.WriteLine(vbNewLine & "Port: " & key & " accessed at " & Now & vbNewLine & "Hacking Commenced At Port: " & key & vbNewLine & "Access To Port Granted")
-        sw2.Close()
+        sw.WriteLine(vbNewLine & "Port: " & key & " accessed at " & Now & vbNewLine & "Hacking Commenced At Port: " & key & vbNewLine & "Access To Port Granted")
+        sw.Close()
 
     End Sub
 
     Private Sub HackPort2()
-        HackPort1("8433575-951456-365")
+        HackPort("8433575-951456-365")
     End Sub
 
     Private Sub HackPort3()
-        HackPort1("8521156-657894-876")
+        HackPort("8521156-657894-876")
     End Sub
 
     Private Sub HackPort4()
-        HackPort1("6745891-852354-951")
+        HackPort("6745891-852354-951")
     End Sub
 
     Private Sub HackPort5()
-        HackPort1("4351836-855317-873")
+        HackPort("4351836-855317-873")
     End Sub
 
     Private Sub HackPort6()
-        HackPort1("3215989-798731-361")
+        HackPort("3215989-798731-361")
     End Sub
 
     Private Sub HackPort7()
-        HackPort1("9513575-654852-917")
+        HackPort("9513575-654852-917")
     End Sub
 
     Private Sub HackPort8()
-        HackPort1("3659512687-35412698547-3215G")
+        HackPort("3659512687-35412698547-3215G")
     End Sub
 
     ''' <summary>
@@ -548,11 +548,11 @@ Public Class frmHackingConsole
     Private Sub mnuSaveHackingLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSaveHackingLog.Click
         Dim sr As System.IO.StreamReader
         sr = New System.IO.StreamReader("templog.thl")
-        Dim sr2 As System.IO.StreamWriter
-        sr2 = New System.IO.StreamWriter("HackingLog.txt")
-        sr2.Write(sr.ReadToEnd)
+        Dim sw As System.IO.StreamWriter
+        sw = New System.IO.StreamWriter("HackingLog.txt")
+        sw.Write(sr.ReadToEnd)
         sr.Close()
-        sr2.Close()
+        sw.Close()
     End Sub
 
     Private Sub mnuMinimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMinimize.Click
@@ -566,15 +566,15 @@ Public Class frmHackingConsole
     Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClose.Click
         Dim sr As System.IO.StreamReader
         sr = New System.IO.StreamReader("templog.thl")
-        Dim sr2 As System.IO.StreamWriter
-        sr2 = New System.IO.StreamWriter("HackingLog.txt")
-        sr2.Write(sr.ReadToEnd)
+        Dim sw As System.IO.StreamWriter
+        sw = New System.IO.StreamWriter("HackingLog.txt")
+        sw.Write(sr.ReadToEnd)
         sr.Close()
         Dim fi As New System.IO.FileInfo("templog.thl")
         If System.IO.File.Exists("templog.thl") Then
             fi.Delete()
         End If
-        sr2.Close()
+        sw.Close()
         Me.Close()
     End Sub
 
@@ -624,9 +624,9 @@ Public Class frmHackingConsole
         Dim response As DialogResult = MessageBox.Show("Are you sure you want to erase all logged history for this hacking session?", "Confirm", _
         MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If response = Windows.Forms.DialogResult.Yes Then
-            Dim sr As New System.IO.StreamWriter("templog.thl")
-            sr.Write("")
-            sr.Close()
+            Dim sw As New System.IO.StreamWriter("templog.thl")
+            sw.Write("")
+            sw.Close()
         End If
     End Sub
 
